@@ -241,7 +241,7 @@ Public Class main
         Dim mp3File As New FileStream(cdb.FileName, FileMode.Open, FileAccess.Read)
         '', and create an array to store the file bytes
 
-        Dim fileBytes(dbyte) As Byte
+        Dim fileBytes(dbyte - 1) As Byte
         ' The stream was just opened at position 0, so seeking from Current lands at the start
         ' offset.
         mp3File.Seek(CType(selstart2.Text, Long), SeekOrigin.Current)

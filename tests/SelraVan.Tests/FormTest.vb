@@ -56,7 +56,7 @@ Public MustInherit Class FormTest
     Private Shared Sub AnswerNewest(ByVal shown As List(Of String), ByVal queue As Queue(Of String), ByVal answered As HashSet(Of Form))
         If Application.OpenForms.Count = 0 Then Return
         Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-        If Not dialog.Modal OrElse Not answered.Add(dialog) Then Return
+        If Not dialog.Modal OrElse Not dialog.Visible OrElse Not answered.Add(dialog) Then Return
         If dialog.GetType().Name = "MessageBoxForm" Then
             shown.Add(CStr(Field(dialog, "msgbox_text")))
             CType(Field(dialog, "buttons"), Button())(0).PerformClick()
@@ -64,9 +64,18 @@ Public MustInherit Class FormTest
             shown.Add("file dialog")
             dialog.Close()
         Else
+            ' Typed as a user does: the folder first, which the dialog moves to, then the file. The
+            ' clicks are posted, as they may open a message box that a later tick must answer.
             Dim fileDialog As Object = Field(dialog, "owner")
-            CType(Field(fileDialog, "fileNameComboBox"), ComboBox).Text = queue.Dequeue()
-            CType(Field(fileDialog, "openSaveButton"), Button).PerformClick()
+            Dim name As ComboBox = CType(Field(fileDialog, "fileNameComboBox"), ComboBox)
+            Dim accept As Button = CType(Field(fileDialog, "openSaveButton"), Button)
+            Dim file As String = queue.Dequeue()
+            dialog.BeginInvoke(New Action(Sub()
+                                              name.Text = Path.GetDirectoryName(file)
+                                              accept.PerformClick()
+                                              name.Text = file
+                                              accept.PerformClick()
+                                          End Sub))
         End If
     End Sub
 
