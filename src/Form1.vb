@@ -48,7 +48,7 @@ Public Class Form1
 
                     Dim fs() As Byte
                     Dim f As New main()
-                    If TextBox2.Text > f.TextBox4.Text Then
+                    If CType(TextBox2.Text, Double) > CType(TextBox4.Text, Double) Then
                         'entered length must be less than length of the song length
                         MsgBox("Error !! The length entered exceeds maximum file length", MsgBoxStyle.Critical)
                     Else
@@ -66,7 +66,7 @@ Public Class Form1
                         Dim f22 As FileStream
                         MsgBox(f.cdb.FileName)
                         f11 = New FileStream(Me.TextBox3.Text, FileMode.Open, FileAccess.Read)
-                        ReDim fs(CInt(lenf))
+                        ReDim fs(CInt(lenf) - 1)
 
                         ' The stream has just been opened, so Current is 0 and this seeks to the
                         ' start position as an absolute byte offset.
@@ -215,8 +215,7 @@ Public Class Form1
                     MsgBox("value in both fields can not be same", MsgBoxStyle.Critical)
                 Else
 
-                    Dim f As New main()
-                    If TextBox2.Text > f.TextBox4.Text Then
+                    If CType(TextBox2.Text, Double) > CType(TextBox4.Text, Double) Then
                         'entered length must be less than length of the song length
                         MsgBox("Error !! The length entered exceeds maximum file length", MsgBoxStyle.Critical)
                     Else
