@@ -542,7 +542,7 @@ Public Class main
             fsize3 = fsize1 + fsize2
             Dim f1 As New FileStream(TextBox9.Text, FileMode.Open, FileAccess.Read)
             Dim f2 As New FileStream(TextBox10.Text, FileMode.Open, FileAccess.Read)
-            Dim fileBytes(fsize3) As Byte
+            Dim fileBytes(fsize3 - 1) As Byte
             f1.Read(fileBytes, 0, fsize1)
             ' The second file lands at offset fsize1, immediately after the first file's bytes.
             f2.Read(fileBytes, fsize1, fsize2)
@@ -618,7 +618,7 @@ Public Class main
 
     End Sub
 
-    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label14.Click
         Try
             Process.Start("www.ixrovia.example")
         Catch
