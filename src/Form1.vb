@@ -73,17 +73,18 @@ Public Class Form1
                         f11.Seek(TextBox1.Text, SeekOrigin.Current) 'setting the position of filestream with respect to text1 i.e staring postion to be selected
 
                         f11.Read(fs, 0, CInt(lenf)) ' fs is a byte array of total size or lenf we ar reading from current location till lenf 
+                        f11.Close()
 
                         Try
                             sfd.Filter = "MP3 Files (*.mp3)|*.mp3"
-                            sfd.ShowDialog()
+                            If sfd.ShowDialog() <> DialogResult.OK Then Exit Sub
 
                             ' An empty file name means no target was chosen, so nothing is
                             ' written.
                             If Not sfd.FileName = "" Then
                                 Dim str() As String = Split(sfd.FileName, "\", -1, CompareMethod.Text)
                                 Dim l As Integer = str.Length
-                                f22 = New FileStream(str(l - 1), FileMode.CreateNew, FileAccess.Write)
+                                f22 = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
                                 f22.Write(fs, 0, fs.Length)
                                 f11.Close()
                                 f22.Close()
@@ -96,7 +97,7 @@ Public Class Form1
                                 Dim l As Integer = str.Length
                                 ' CreateNew throws when the chosen file already exists, so this
                                 ' path reopens it with Truncate and the clip overwrites it.
-                                f22 = New FileStream(str(l - 1), FileMode.Truncate, FileAccess.Write)
+                                f22 = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
                                 f22.Write(fs, 0, fs.Length)
                                 f11.Close()
                                 f22.Close()
@@ -142,12 +143,12 @@ Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Backspace and other control keys also fail this test, so they show the same message and are
-    ''' reverted.
+    ''' Backspace passes, so a typed value can be corrected. Other control keys fail this test, so
+    ''' they show the same message and are reverted.
     ''' </summary>
     Private Function NumbersOnly(ByVal pstrChar) As Boolean
 
-        If pstrChar >= "0" And pstrChar <= "9" Then
+        If pstrChar >= "0" And pstrChar <= "9" Or pstrChar = ControlChars.Back Then
             Return True
         Else
             MsgBox("Only number is allowed", MsgBoxStyle.Critical)

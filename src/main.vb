@@ -12,7 +12,7 @@ Public Class main
     Private track1max As Object
     Private track2max As Object
 
-    Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Long) As IntPtr
+    Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As IntPtr
     Private Declare Function GetSystemMenu Lib "user32" (ByVal hWnd As IntPtr, ByVal bRevert As Boolean) As IntPtr
     Private Declare Function GetMenuItemCount Lib "user32" (ByVal hMenu As IntPtr) As Integer
     Private Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As IntPtr) As Boolean
@@ -246,12 +246,13 @@ Public Class main
         ' offset.
         mp3File.Seek(CType(selstart2.Text, Long), SeekOrigin.Current)
         mp3File.Read(fileBytes, 0, dbyte)
+        mp3File.Close()
         Try
 
             Dim stream As FileStream
 
             sfd.Filter = "MP3 Files (*.mp3)|*.mp3"
-            sfd.ShowDialog()
+            If sfd.ShowDialog() <> DialogResult.OK Then Exit Sub
             If (sfd.FileName <> "") Then
 
 
@@ -259,7 +260,7 @@ Public Class main
                 Dim flength As Integer = sfiles.Length
                 ' CreateNew throws if the file already exists. The Catch below then reopens it
                 ' with Truncate and overwrites it.
-                stream = New FileStream(sfiles(flength - 1), FileMode.CreateNew, FileAccess.Write)
+                stream = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
                 stream.Write(fileBytes, 0, fileBytes.Length)
 
                 mp3File.Close()
@@ -274,7 +275,7 @@ Public Class main
                 Dim stream As FileStream
                 ' Truncate only works on an existing file. This path runs after CreateNew has
                 ' failed.
-                stream = New FileStream(sfiles(flength - 1), FileMode.Truncate, FileAccess.Write)
+                stream = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
                 stream.Write(fileBytes, 0, fileBytes.Length)
                 mp3File.Close()
                 stream.Close()
@@ -290,7 +291,7 @@ Public Class main
     ''' </summary>
     Private Sub Button1_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cdb.Filter = "MP3 Files (*.mp3)|*.mp3"
-        cdb.ShowDialog()
+        If cdb.ShowDialog() <> DialogResult.OK Then Exit Sub
         Try
             ' Only a non-empty path resets the labels and buttons and loads the player. Otherwise
             ' the current file stays.
@@ -388,7 +389,7 @@ Public Class main
             Exit Sub
         End If
 
-        If Label7.Text > 1 And Label6.Text > 1 And CType(Label7.Text, Double) > CType(Label6.Text, Double) Then
+        If Label7.Text >= 0 And Label6.Text >= 0 And CType(Label7.Text, Double) > CType(Label6.Text, Double) Then
             ' The selection length in bytes, shown as Length.
             Label8.Text = CType(Val(Label7.Text) - Val(Label6.Text), String)
             If Label8.Text = "0" Then
@@ -481,7 +482,7 @@ Public Class main
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ofd.Filter = "MP3 Files (*.mp3)|*.mp3"
-        ofd.ShowDialog()
+        If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Len(ofd.FileName) > 0 Then
             Dim filename As Array
             filename = Split(ofd.FileName, "\")
@@ -496,7 +497,7 @@ Public Class main
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ofd.Filter = "MP3 Files (*.mp3)|*.mp3"
-        ofd.ShowDialog()
+        If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Len(ofd.FileName) > 0 Then
             Dim filename As Array
             filename = Split(ofd.FileName, "\")
@@ -524,7 +525,7 @@ Public Class main
 
         End If
         sfd.Filter = "MP3 Files (*.mp3)|*.mp3"
-        sfd.ShowDialog()
+        If sfd.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The target must differ from both sources, because the sources are opened and read only
         ' after this point.
         If sfd.FileName = TextBox9.Text Or sfd.FileName = TextBox10.Text Then

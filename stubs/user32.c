@@ -27,7 +27,7 @@ int GetMenuItemCount(menu *m)
     return m ? m->items : -1;
 }
 
-void *RemoveMenu(menu *m, int position, long flags)
+void *RemoveMenu(menu *m, int position, unsigned int flags)
 {
     if (!m || position < 0 || position >= m->items)
         return 0;

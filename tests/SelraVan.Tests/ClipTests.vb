@@ -31,6 +31,10 @@ Public Class ClipTests
         Assert.Equal(MPPlayStateConstants.mpPlaying, form.mp.PlayState)
         Assert.InRange(CDbl(form.TextBox1.Text), 29.5, 30.5)
         Assert.True(form.Button12.Enabled)
+
+        form.Button5.PerformClick()
+        Assert.Equal({"file dialog"}, Answer(AddressOf form.Button1.PerformClick))
+        Assert.False(form.Button5.Enabled)
     End Sub
 
     <Fact>
@@ -96,6 +100,10 @@ Public Class ClipTests
         File.WriteAllBytes(target, New Byte(20000) {})
         Assert.Contains("Clipped song saved successfully.", Answer(AddressOf form.Button10.PerformClick, target))
         Assert.Equal(Bytes(FirstSong, 3000, 6000), File.ReadAllBytes(target))
+
+        File.Delete(target)
+        Assert.Equal({"file dialog"}, Answer(AddressOf form.Button10.PerformClick))
+        Assert.False(File.Exists(target))
     End Sub
 
     <Fact>

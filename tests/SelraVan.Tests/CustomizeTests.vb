@@ -18,6 +18,10 @@ Public Class CustomizeTests
         Dim target As String = Path.Combine(Scratch, "frame.mp3")
         Assert.Contains("Clipped song saved successfully.", Answer(AddressOf custom.Button1.PerformClick, target))
         Assert.Equal(Bytes(FirstSong, 1000, 4000), File.ReadAllBytes(target))
+
+        File.Delete(target)
+        Assert.Equal({"", "file dialog"}, Answer(AddressOf custom.Button1.PerformClick))
+        Assert.False(File.Exists(target))
     End Sub
 
     <Fact>
@@ -45,11 +49,11 @@ Public Class CustomizeTests
         Assert.Equal("", custom.mp1.FileName)
     End Sub
 
-    ''' <summary>Types a key as a TextBox takes it: KeyPress, then the character unless it was handled.</summary>
+    ''' <summary>Types a key as a TextBox takes it: KeyPress, then the character (Backspace deletes one) unless it was handled.</summary>
     Private Shared Sub Type(ByVal box As TextBox, ByVal key As Char)
         Dim args As New KeyPressEventArgs(key)
         Raise(box, "OnKeyPress", args)
-        If Not args.Handled Then box.AppendText(key)
+        If Not args.Handled Then box.Text = If(key = ControlChars.Back, box.Text.Remove(box.Text.Length - 1), box.Text & key)
     End Sub
 
     <Fact>
@@ -59,5 +63,7 @@ Public Class CustomizeTests
         Assert.Equal("123", custom.TextBox1.Text)
         Assert.Equal({"Only number is allowed"}, Answer(Sub() Type(custom.TextBox1, "a"c)))
         Assert.Equal("123", custom.TextBox1.Text)
+        Assert.Empty(Answer(Sub() Type(custom.TextBox1, ControlChars.Back)))
+        Assert.Equal("12", custom.TextBox1.Text)
     End Sub
 End Class

@@ -62,7 +62,7 @@ Public MustInherit Class FormTest
             CType(Field(dialog, "buttons"), Button())(0).PerformClick()
         ElseIf queue.Count = 0 Then
             shown.Add("file dialog")
-            dialog.Close()
+            CType(Field(Field(dialog, "owner"), "cancelButton"), Button).PerformClick()
         Else
             ' Typed as a user does: the folder first, which the dialog moves to, then the file. The
             ' clicks are posted, as they may open a message box that a later tick must answer.

@@ -15,6 +15,10 @@ Public Class JoinAndLinksTests
         Dim target As String = Path.Combine(Scratch, "joined.mp3")
         Assert.Equal({"Songs joined successfully."}, Answer(AddressOf form.Button15.PerformClick, target))
         Assert.Equal(File.ReadAllBytes(FirstSong).Concat(File.ReadAllBytes(SecondSong)), File.ReadAllBytes(target))
+
+        File.Delete(target)
+        Assert.Equal({"file dialog"}, Answer(AddressOf form.Button15.PerformClick))
+        Assert.False(File.Exists(target))
     End Sub
 
     <Fact>
@@ -26,6 +30,7 @@ Public Class JoinAndLinksTests
         Dim form As SelraVan.main = ShowTab(Function(main) main.TabPage2)
         Assert.Equal({"Please select first song"}, Answer(AddressOf form.Button15.PerformClick))
         Answer(AddressOf form.Button13.PerformClick, first)
+        Answer(AddressOf form.Button14.PerformClick)
         Assert.Equal({"Please select second song"}, Answer(AddressOf form.Button15.PerformClick))
         Answer(AddressOf form.Button14.PerformClick, second)
         Assert.Contains("The target file can not have the same name as the source files.please select a different file name.", Answer(AddressOf form.Button15.PerformClick, second))
