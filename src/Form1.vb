@@ -82,24 +82,18 @@ Public Class Form1
                             ' An empty file name means no target was chosen, so nothing is
                             ' written.
                             If Not sfd.FileName = "" Then
-                                Dim str() As String = Split(sfd.FileName, "\", -1, CompareMethod.Text)
-                                Dim l As Integer = str.Length
                                 f22 = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
                                 f22.Write(fs, 0, fs.Length)
-                                f11.Close()
                                 f22.Close()
                                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
 
                             End If
                         Catch ex As Exception
                             If Not sfd.FileName = "" Then
-                                Dim str() As String = Split(sfd.FileName, "\", -1, CompareMethod.Text)
-                                Dim l As Integer = str.Length
                                 ' CreateNew throws when the chosen file already exists, so this
                                 ' path reopens it with Truncate and the clip overwrites it.
                                 f22 = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
                                 f22.Write(fs, 0, fs.Length)
-                                f11.Close()
                                 f22.Close()
                                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
 

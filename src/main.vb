@@ -256,28 +256,22 @@ Public Class main
             If (sfd.FileName <> "") Then
 
 
-                Dim sfiles As Array = Split(sfd.FileName, "\")
-                Dim flength As Integer = sfiles.Length
                 ' CreateNew throws if the file already exists. The Catch below then reopens it
                 ' with Truncate and overwrites it.
                 stream = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
                 stream.Write(fileBytes, 0, fileBytes.Length)
 
-                mp3File.Close()
                 stream.Close()
                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
             End If
 
         Catch ee As Exception
             If (sfd.FileName <> "") Then
-                Dim sfiles As Array = Split(sfd.FileName, "\")
-                Dim flength As Integer = sfiles.Length
                 Dim stream As FileStream
                 ' Truncate only works on an existing file. This path runs after CreateNew has
                 ' failed.
                 stream = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
                 stream.Write(fileBytes, 0, fileBytes.Length)
-                mp3File.Close()
                 stream.Close()
                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
             End If
