@@ -8,10 +8,6 @@ Imports Microsoft.Win32.Registry
 ''' (bytes per second).
 ''' </summary>
 Public Class main
-    Private str As Double
-    Private track1max As Object
-    Private track2max As Object
-
     Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As IntPtr
     Private Declare Function GetSystemMenu Lib "user32" (ByVal hWnd As IntPtr, ByVal bRevert As Boolean) As IntPtr
     Private Declare Function GetMenuItemCount Lib "user32" (ByVal hMenu As IntPtr) As Integer
@@ -213,7 +209,6 @@ Public Class main
         ' file.
         TrackBar2.Maximum = CType(TextBox3.Text, Integer)
         TrackBar2.Minimum = 0
-        str = Val(TrackBar1.Maximum) / Val(TextBox3.Text)
         TextBox6.Text = mp.CurrentPosition
         ' TextBox1 is overwritten with the duration in seconds. Every bytes-per-second ratio
         ' divides by this box.
@@ -401,7 +396,6 @@ Public Class main
     End Sub
 
     Private Sub Button8_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim f4 As New System.Windows.Forms.Form
         Dim f3 As New frmabout
 
         f3.TextBox1.Text = "DONOT"
@@ -478,10 +472,6 @@ Public Class main
         ofd.Filter = "MP3 Files (*.mp3)|*.mp3"
         If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Len(ofd.FileName) > 0 Then
-            Dim filename As Array
-            filename = Split(ofd.FileName, "\")
-            Dim length As Integer
-            length = filename.Length
             TextBox9.Text = ofd.FileName
             ' The size is captured now and the join reads exactly this many bytes later. A file
             ' changed after browsing is not re-measured.
@@ -493,10 +483,6 @@ Public Class main
         ofd.Filter = "MP3 Files (*.mp3)|*.mp3"
         If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
         If Len(ofd.FileName) > 0 Then
-            Dim filename As Array
-            filename = Split(ofd.FileName, "\")
-            Dim length As Integer
-            length = filename.Length
             TextBox10.Text = ofd.FileName
             seclen.Text = CType(FileLen(ofd.FileName), String)
         End If
