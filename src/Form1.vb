@@ -46,7 +46,7 @@ Public Class Form1
                     MsgBox("value in both fields can not be same", MsgBoxStyle.Critical)
                 Else
 
-                    Dim fs() As Byte
+                    Dim fileBytes() As Byte
                     Dim f As New main()
                     If CType(TextBox2.Text, Double) > CType(TextBox4.Text, Double) Then
                         'entered length must be less than length of the song length
@@ -62,18 +62,18 @@ Public Class Form1
 
 
 
-                        Dim f11 As FileStream
-                        Dim f22 As FileStream
+                        Dim mp3File As FileStream
+                        Dim stream As FileStream
                         MsgBox(f.cdb.FileName)
-                        f11 = New FileStream(Me.TextBox3.Text, FileMode.Open, FileAccess.Read)
-                        ReDim fs(CInt(lenf) - 1)
+                        mp3File = New FileStream(Me.TextBox3.Text, FileMode.Open, FileAccess.Read)
+                        ReDim fileBytes(CInt(lenf) - 1)
 
                         ' The stream has just been opened, so Current is 0 and this seeks to the
                         ' start position as an absolute byte offset.
-                        f11.Seek(TextBox1.Text, SeekOrigin.Current) 'setting the position of filestream with respect to text1 i.e staring postion to be selected
+                        mp3File.Seek(TextBox1.Text, SeekOrigin.Current) 'setting the position of filestream with respect to text1 i.e staring postion to be selected
 
-                        f11.Read(fs, 0, CInt(lenf)) ' fs is a byte array of total size or lenf we ar reading from current location till lenf 
-                        f11.Close()
+                        mp3File.Read(fileBytes, 0, CInt(lenf)) ' fileBytes is a byte array of total size or lenf we ar reading from current location till lenf 
+                        mp3File.Close()
 
                         Try
                             sfd.Filter = "MP3 Files (*.mp3)|*.mp3"
@@ -82,9 +82,9 @@ Public Class Form1
                             ' An empty file name means no target was chosen, so nothing is
                             ' written.
                             If Not sfd.FileName = "" Then
-                                f22 = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
-                                f22.Write(fs, 0, fs.Length)
-                                f22.Close()
+                                stream = New FileStream(sfd.FileName, FileMode.CreateNew, FileAccess.Write)
+                                stream.Write(fileBytes, 0, fileBytes.Length)
+                                stream.Close()
                                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
 
                             End If
@@ -92,9 +92,9 @@ Public Class Form1
                             If Not sfd.FileName = "" Then
                                 ' CreateNew throws when the chosen file already exists, so this
                                 ' path reopens it with Truncate and the clip overwrites it.
-                                f22 = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
-                                f22.Write(fs, 0, fs.Length)
-                                f22.Close()
+                                stream = New FileStream(sfd.FileName, FileMode.Truncate, FileAccess.Write)
+                                stream.Write(fileBytes, 0, fileBytes.Length)
+                                stream.Close()
                                 MsgBox("Clipped song saved successfully.", MsgBoxStyle.Information)
 
                             End If
