@@ -177,7 +177,7 @@ Public Class main
 
     Private Sub TrackBar1_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
         ' TrackBar1's value is taken directly as a position in seconds.
-        mp.CurrentPosition = CType(TrackBar1.Value, Double)
+        mp.CurrentPosition = TrackBar1.Value
 
     End Sub
 
